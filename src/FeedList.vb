@@ -21,7 +21,6 @@ Public Class FeedList
 
     Private Sub BtnDelete_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnDelete.Click
         On Error Resume Next
-        ListBoxFeeds.Items.Remove(ListBoxFeeds.SelectedItem)
         ' Item(1) is taken as the root element, so the feed file must hold exactly one node, such
         ' as an XML declaration, before it.
         For intA As Integer = 0 To doc.ChildNodes.Item(1).ChildNodes.Count - 1
@@ -38,6 +37,8 @@ Public Class FeedList
                 End If
             End If
         Next
+        ' The list entry goes last: removing it can clear the selection, and the text box with it.
+        ListBoxFeeds.Items.Remove(ListBoxFeeds.SelectedItem)
 
     End Sub
 

@@ -25,6 +25,7 @@ Partial Class FeedReader
         Me.menuFeedList = New System.Windows.Forms.MenuItem
         Me.mnuFeeds = New System.Windows.Forms.MenuItem
         Me.mnuNotification = New System.Windows.Forms.MenuItem
+        Me.mnuLog = New System.Windows.Forms.MenuItem
         Me.MenuItem1 = New System.Windows.Forms.MenuItem
         Me.MenuClose = New System.Windows.Forms.MenuItem
         Me.Notification1 = New Microsoft.WindowsCE.Forms.Notification
@@ -45,6 +46,7 @@ Partial Class FeedReader
         '
         Me.menuFeedList.MenuItems.Add(Me.mnuFeeds)
         Me.menuFeedList.MenuItems.Add(Me.mnuNotification)
+        Me.menuFeedList.MenuItems.Add(Me.mnuLog)
         Me.menuFeedList.MenuItems.Add(Me.MenuItem1)
         Me.menuFeedList.Text = "Tools"
         '
@@ -55,6 +57,10 @@ Partial Class FeedReader
         'mnuNotification
         '
         Me.mnuNotification.Text = "Notification"
+        '
+        'mnuLog
+        '
+        Me.mnuLog.Text = "Log"
         '
         'MenuItem1
         '
@@ -141,6 +147,7 @@ Partial Class FeedReader
     Friend WithEvents BtnStart1 As RssRefresherGarvilio.GradientFilledButton
     Friend WithEvents mnuFeeds As System.Windows.Forms.MenuItem
     Friend WithEvents mnuNotification As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuLog As System.Windows.Forms.MenuItem
     Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
     Friend WithEvents txtRss As System.Windows.Forms.TextBox
 

@@ -173,6 +173,13 @@ Public Class FeedReader
         frmSelectedItems.ShowDialog()
     End Sub
 
+    ''' <summary>
+    ''' Shown with Show: the Log form has no border and nothing on it closes it.
+    ''' </summary>
+    Private Sub mnuLog_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuLog.Click
+        Log.Show()
+    End Sub
+
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
         Help.ShowDialog()
     End Sub

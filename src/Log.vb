@@ -103,9 +103,10 @@ Public Class Log
         If arr.Count = 0 Then
             Return strTemp
         Else
+            If strTemp <> "" Then arr.Add(strTemp)
             strTemp = "'"
             For currentindex = 0 To arr.Count - 1
-                If currentindex < arr.Count - 1 And Not currentindex = 0 Then
+                If Not currentindex = 0 Then
                     strTemp = strTemp & ControlChars.CrLf
                 End If
                 strTemp = strTemp & arr(currentindex)
