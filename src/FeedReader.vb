@@ -140,6 +140,8 @@ Public Class FeedReader
     ''' RefreshTime, e.g. 120 gives two minutes.
     ''' </summary>
     Private Sub BalanceTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BalanceTimer.Tick
+        ' Focusing the seconds box while counting leaves "Sec" in the label; the count starts over.
+        If BalanceSecs.Text = "Sec" Then BalanceSecs.Text = RefreshTime.Value
         BalanceSecs.Text = CInt(BalanceSecs.Text) - 1
         If CInt(BalanceSecs.Text) = 0 Then
             BalanceTimer.Enabled = False

@@ -44,9 +44,11 @@ Public Class JobTests
         Pump(1000)
         Assert.Contains("7 : Bay 305/8 v Cape", main.txtRss.Text)
         Assert.Equal("2", main.BalanceSecs.Text)
-        Click(main.BtnStart1)
         GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main.RefreshTime, {EventArgs.Empty})
         Assert.Equal("Sec", main.BalanceSecs.Text)
+        Pump(1000)
+        Assert.Equal("1", main.BalanceSecs.Text)
+        Click(main.BtnStart1)
     End Sub
 
     <Fact>
