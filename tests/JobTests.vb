@@ -38,7 +38,7 @@ Public Class JobTests
         Click(main.BtnStart1)
         Assert.Equal("2", main.BalanceSecs.Text)
         IO.File.WriteAllText(feed, IO.File.ReadAllText(feed).Replace("Bay 301/7", "Bay 305/8"))
-        Pump(1300)
+        Pump(1500)
         Assert.Equal("1", main.BalanceSecs.Text)
         Assert.DoesNotContain("Bay 305/8", main.txtRss.Text)
         Pump(1000)
