@@ -31,8 +31,8 @@ Public Class FeedList
                 ' Matches on the text box, which the list selection fills, so the file entry
                 ' removed is the one last selected.
                 If (FeedText = txtFeed.Text) Then
-                    ' Removes only the text inside the matching Feed element.
-                    nodeI.RemoveChild(nodeI.FirstChild)
+                    ' Removes the matching Feed element itself, so no empty entry is left behind.
+                    nodeI.ParentNode.RemoveChild(nodeI)
                     doc.Save(FeedReader.FeedFile)
                 End If
             End If
@@ -47,7 +47,13 @@ Public Class FeedList
     End Sub
 
     Private Sub FeedList_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
-        ' Add appends to this document's root element, so the file must already contain one.
-        doc.Load(FeedReader.FeedFile)
+        ' Add appends to this document's root element. Before the file exists, as on a first run, the
+        ' document starts with the default feed that the list shows, and the file's folder is made.
+        If IO.File.Exists(FeedReader.FeedFile) Then
+            doc.Load(FeedReader.FeedFile)
+        Else
+            doc.LoadXml("<?xml version=""1.0"" encoding=""utf-8""?><FeedList><Feed>" & FeedReader.Fname & "</Feed></FeedList>")
+            IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(FeedReader.FeedFile))
+        End If
     End Sub
 End Class

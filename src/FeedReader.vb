@@ -99,6 +99,8 @@ Public Class FeedReader
                 End If
 
                 Err.Clear()
+            Else
+                Err.Clear()
             End If
         Next i
         txtRss.Text = S_Items
@@ -143,7 +145,7 @@ Public Class FeedReader
         ' Focusing the seconds box while counting leaves "Sec" in the label; the count starts over.
         If BalanceSecs.Text = "Sec" Then BalanceSecs.Text = RefreshTime.Value
         BalanceSecs.Text = CInt(BalanceSecs.Text) - 1
-        If CInt(BalanceSecs.Text) = 0 Then
+        If CInt(BalanceSecs.Text) <= 0 Then
             BalanceTimer.Enabled = False
             ReadRss()
             BalanceSecs.Text = RefreshTime.Value

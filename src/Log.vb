@@ -22,7 +22,6 @@ Public Class Log
     Protected Overrides Sub OnPaintBackground(ByVal e As PaintEventArgs)
         Dim g As Graphics = e.Graphics
         GradientFill.Fill(g, Me.ClientRectangle, Color.Blue, Color.WhiteSmoke, GradientFill.FillDirection.TopToBottom)
-        g.Dispose()
     End Sub
 
     Dim drawFont As New Font("Arial", 9, FontStyle.Regular)
@@ -98,13 +97,14 @@ Public Class Log
                 strTemp = ""
             End If
         Next inc
+        g.Dispose()
 
         ' Text that never fills a line, including empty text, is returned as it is.
         If arr.Count = 0 Then
             Return strTemp
         Else
             If strTemp <> "" Then arr.Add(strTemp)
-            strTemp = "'"
+            strTemp = ""
             For currentindex = 0 To arr.Count - 1
                 If Not currentindex = 0 Then
                     strTemp = strTemp & ControlChars.CrLf

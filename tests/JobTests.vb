@@ -89,8 +89,23 @@ Public Class JobTests
         Dim saved As String = IO.File.ReadAllText(main.FeedFile)
         Assert.DoesNotContain("http://b.example/rss", saved)
         Assert.Contains("<Feed>http://a.example/rss</Feed>", saved)
+        Assert.Single(Text.RegularExpressions.Regex.Matches(saved, "<Feed>"))
         feeds.mnuClose.PerformClick()
         Assert.False(feeds.Visible)
+
+        ' First run: neither the list file nor its folder exists yet.
+        Forms.FeedReader = Nothing
+        Forms.FeedList = Nothing
+        main = Forms.FeedReader
+        main.FeedFile = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName(), "FeedList.xml")
+        main.Show()
+        feeds = Forms.FeedList
+        feeds.Show()
+        feeds.txtFeed.Text = "http://b.example/rss"
+        Click(feeds.BtnAdd)
+        Dim doc As New Xml.XmlDocument
+        doc.Load(main.FeedFile)
+        Assert.Equal({main.Fname, "http://b.example/rss"}, doc.DocumentElement.ChildNodes.Cast(Of Xml.XmlNode)().Select(Function(n) n.InnerText))
     End Sub
 
     <Fact>
@@ -116,10 +131,14 @@ Public Class JobTests
         Dim entries = log.PanelLogs.Controls.OfType(Of LogTxt)().ToArray()
         Dim lines As String() = Split(entries(0).LogDetail, vbCrLf)
         Assert.True(lines.Length > 2)
-        Assert.Equal("'" & note, String.Concat(lines))
+        Assert.Equal(note, String.Concat(lines))
         Assert.True(entries(0).Height >= lines.Length * entries(0).Font.Height)
         Assert.Equal("short note", entries(1).LogDetail)
         Assert.Equal(entries(0).Bottom + 1, entries(1).Top)
+        Using picture As New Bitmap(10, 10), g As Graphics = Graphics.FromImage(picture)
+            GetType(Control).GetMethod("OnPaintBackground", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(log, {New PaintEventArgs(g, New Rectangle(0, 0, 10, 10))})
+            g.FillRectangle(Brushes.Red, 0, 0, 1, 1)
+        End Using
     End Sub
 
     <Fact>
