@@ -98,10 +98,8 @@ Public Class FeedReader
                     If Item <> "" Then Rtext = Rtext & vbCrLf & Item & vbCrLf
                 End If
 
-                Err.Clear()
-            Else
-                Err.Clear()
             End If
+            Err.Clear()
         Next i
         txtRss.Text = S_Items
         NotifySecs = CSng(frmSelectedItems.NotifySeconds.Value)
