@@ -22,11 +22,11 @@ Partial Class FeedReader
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FeedReader))
         Me.mainMenu1 = New System.Windows.Forms.MainMenu
-        Me.menuFeedList = New System.Windows.Forms.MenuItem
+        Me.mnuTools = New System.Windows.Forms.MenuItem
         Me.mnuFeeds = New System.Windows.Forms.MenuItem
         Me.mnuNotification = New System.Windows.Forms.MenuItem
         Me.mnuLog = New System.Windows.Forms.MenuItem
-        Me.MenuItem1 = New System.Windows.Forms.MenuItem
+        Me.mnuHelp = New System.Windows.Forms.MenuItem
         Me.MenuClose = New System.Windows.Forms.MenuItem
         Me.Notification1 = New Microsoft.WindowsCE.Forms.Notification
         Me.RefreshTime = New System.Windows.Forms.NumericUpDown
@@ -39,16 +39,16 @@ Partial Class FeedReader
         '
         'mainMenu1
         '
-        Me.mainMenu1.MenuItems.Add(Me.menuFeedList)
+        Me.mainMenu1.MenuItems.Add(Me.mnuTools)
         Me.mainMenu1.MenuItems.Add(Me.MenuClose)
         '
-        'menuFeedList
+        'mnuTools
         '
-        Me.menuFeedList.MenuItems.Add(Me.mnuFeeds)
-        Me.menuFeedList.MenuItems.Add(Me.mnuNotification)
-        Me.menuFeedList.MenuItems.Add(Me.mnuLog)
-        Me.menuFeedList.MenuItems.Add(Me.MenuItem1)
-        Me.menuFeedList.Text = "Tools"
+        Me.mnuTools.MenuItems.Add(Me.mnuFeeds)
+        Me.mnuTools.MenuItems.Add(Me.mnuNotification)
+        Me.mnuTools.MenuItems.Add(Me.mnuLog)
+        Me.mnuTools.MenuItems.Add(Me.mnuHelp)
+        Me.mnuTools.Text = "Tools"
         '
         'mnuFeeds
         '
@@ -62,9 +62,9 @@ Partial Class FeedReader
         '
         Me.mnuLog.Text = "Log"
         '
-        'MenuItem1
+        'mnuHelp
         '
-        Me.MenuItem1.Text = "Help"
+        Me.mnuHelp.Text = "Help"
         '
         'MenuClose
         '
@@ -141,14 +141,14 @@ Partial Class FeedReader
     Friend WithEvents RefreshTime As System.Windows.Forms.NumericUpDown
     Friend WithEvents BalanceSecs As System.Windows.Forms.Label
     Friend WithEvents TxtBoxTimer As System.Windows.Forms.Timer
-    Friend WithEvents menuFeedList As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuTools As System.Windows.Forms.MenuItem
     Friend WithEvents MenuClose As System.Windows.Forms.MenuItem
     Friend WithEvents BalanceTimer As System.Windows.Forms.Timer
     Friend WithEvents BtnStart1 As RssRefresherGarvilio.GradientFilledButton
     Friend WithEvents mnuFeeds As System.Windows.Forms.MenuItem
     Friend WithEvents mnuNotification As System.Windows.Forms.MenuItem
     Friend WithEvents mnuLog As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuHelp As System.Windows.Forms.MenuItem
     Friend WithEvents txtRss As System.Windows.Forms.TextBox
 
 End Class

@@ -16,7 +16,7 @@ Partial Class Help
     Private mainMenu1 As System.Windows.Forms.MainMenu
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuClose As System.Windows.Forms.MenuItem
     Friend WithEvents Label4 As System.Windows.Forms.Label
 
     'NOTE: The following procedure is required by the Windows Form Designer
@@ -26,7 +26,7 @@ Partial Class Help
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Help))
         Me.mainMenu1 = New System.Windows.Forms.MainMenu()
-        Me.MenuItem1 = New System.Windows.Forms.MenuItem()
+        Me.mnuClose = New System.Windows.Forms.MenuItem()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
@@ -34,11 +34,11 @@ Partial Class Help
         '
         'mainMenu1
         '
-        Me.mainMenu1.MenuItems.Add(Me.MenuItem1)
+        Me.mainMenu1.MenuItems.Add(Me.mnuClose)
         '
-        'MenuItem1
+        'mnuClose
         '
-        Me.MenuItem1.Text = "Close"
+        Me.mnuClose.Text = "Close"
         '
         'Label1
         '

@@ -15,7 +15,7 @@ Partial Class Log
     Private components As System.ComponentModel.IContainer
     Private mainMenu1 As System.Windows.Forms.MainMenu
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
-    Friend WithEvents GradientFilledButtonStart As GradientFilledButton
+    Friend WithEvents GradientFilledButtonSend As GradientFilledButton
     Friend WithEvents PanelLogs As System.Windows.Forms.Panel
     Friend WithEvents MyLogs As System.Data.DataTable
     Friend WithEvents LogText As System.Data.DataColumn
@@ -30,7 +30,7 @@ Partial Class Log
     Private Sub InitializeComponent()
         Me.mainMenu1 = New System.Windows.Forms.MainMenu()
         Me.Panel1 = New System.Windows.Forms.Panel()
-        Me.GradientFilledButtonStart = New GradientFilledButton()
+        Me.GradientFilledButtonSend = New GradientFilledButton()
         Me.PanelLogs = New System.Windows.Forms.Panel()
         Me.MyLogs = New System.Data.DataTable()
         Me.LogText = New System.Data.DataColumn()
@@ -44,23 +44,23 @@ Partial Class Log
         'Panel1
         '
         Me.Panel1.Controls.Add(Me.txtLog)
-        Me.Panel1.Controls.Add(Me.GradientFilledButtonStart)
+        Me.Panel1.Controls.Add(Me.GradientFilledButtonSend)
         Me.Panel1.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.Panel1.Location = New System.Drawing.Point(0, 231)
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(240, 37)
         '
-        'GradientFilledButtonStart
+        'GradientFilledButtonSend
         '
-        Me.GradientFilledButtonStart.BackColor = System.Drawing.SystemColors.Highlight
-        Me.GradientFilledButtonStart.EndColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.GradientFilledButtonStart.ForeColor = System.Drawing.SystemColors.Info
-        Me.GradientFilledButtonStart.Location = New System.Drawing.Point(180, 6)
-        Me.GradientFilledButtonStart.Name = "GradientFilledButtonStart"
-        Me.GradientFilledButtonStart.Size = New System.Drawing.Size(57, 30)
-        Me.GradientFilledButtonStart.StartColor = System.Drawing.Color.Gray
-        Me.GradientFilledButtonStart.TabIndex = 11
-        Me.GradientFilledButtonStart.Text = "Send"
+        Me.GradientFilledButtonSend.BackColor = System.Drawing.SystemColors.Highlight
+        Me.GradientFilledButtonSend.EndColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.GradientFilledButtonSend.ForeColor = System.Drawing.SystemColors.Info
+        Me.GradientFilledButtonSend.Location = New System.Drawing.Point(180, 6)
+        Me.GradientFilledButtonSend.Name = "GradientFilledButtonSend"
+        Me.GradientFilledButtonSend.Size = New System.Drawing.Size(57, 30)
+        Me.GradientFilledButtonSend.StartColor = System.Drawing.Color.Gray
+        Me.GradientFilledButtonSend.TabIndex = 11
+        Me.GradientFilledButtonSend.Text = "Send"
         '
         'PanelLogs
         '

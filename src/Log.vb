@@ -46,7 +46,7 @@ Public Class Log
 
 #Region "Logs"
 
-    Private Sub GradientFilledButtonSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GradientFilledButtonStart.Click
+    Private Sub GradientFilledButtonSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GradientFilledButtonSend.Click
         AddLog(txtLog.Text)
     End Sub
     Dim Top As Integer

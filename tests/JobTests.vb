@@ -113,7 +113,7 @@ Public Class JobTests
         Dim help = Forms.Help
         help.Show()
         Assert.Contains("Start", help.Label3.Text)
-        help.MenuItem1.PerformClick()
+        help.mnuClose.PerformClick()
         Assert.False(help.Visible)
     End Sub
 
@@ -125,9 +125,9 @@ Public Class JobTests
         Assert.True(log.Visible)
         Dim note As String = "The first log note is long enough to need more than one line of the panel width, and the tail may vanish at the end"
         log.txtLog.Text = note
-        Click(log.GradientFilledButtonStart)
+        Click(log.GradientFilledButtonSend)
         log.txtLog.Text = "short note"
-        Click(log.GradientFilledButtonStart)
+        Click(log.GradientFilledButtonSend)
         Dim entries = log.PanelLogs.Controls.OfType(Of LogTxt)().ToArray()
         Dim lines As String() = Split(entries(0).LogDetail, vbCrLf)
         Assert.True(lines.Length > 2)
