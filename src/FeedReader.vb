@@ -24,7 +24,7 @@ Public Class FeedReader
 
 
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FeedReader_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         fillFeedList()
         If FeedList.ListBoxFeeds.Text <> "" Then
             txtRss.Text = " Click Start Button to Download data from " & FeedList.ListBoxFeeds.Text
@@ -45,8 +45,8 @@ Public Class FeedReader
         ' Entries are the children of the document's second top-level node, each taken by its
         ' inner text.
         For i As Integer = 0 To xdoc.ChildNodes(1).ChildNodes.Count - 1
-            Dim root As XmlNode = xdoc.ChildNodes(1).ChildNodes(i)
-            Element = root.InnerText
+            Dim feedNode As XmlNode = xdoc.ChildNodes(1).ChildNodes(i)
+            Element = feedNode.InnerText
             If Err.Number = 0 Then
                 FeedList.ListBoxFeeds.Items.Add(Element)
             Else
@@ -66,7 +66,7 @@ Public Class FeedReader
             FeedName = Fname
         End If
 
-        Dim stop1 As Integer = 0
+        Dim ItemNo As Integer = 0
         Dim S_Items As String = ""
         xdoc.Load(FeedName)
         newList = New LinkLabel
@@ -80,21 +80,21 @@ Public Class FeedReader
         ' Every child of the root's first element gets a number, not only items, so channel fields
         ' are counted too.
         For i As Integer = 0 To xdoc.DocumentElement.FirstChild.ChildNodes.Count - 1
-            Dim root As XmlNode = xdoc.DocumentElement.FirstChild.ChildNodes(i)
-            Dim Item As Object = root.FirstChild.InnerText.ToString()
+            Dim child As XmlNode = xdoc.DocumentElement.FirstChild.ChildNodes(i)
+            Dim Item As Object = child.FirstChild.InnerText.ToString()
             If Err.Number = 0 Then
                 ' The number counts only nodes read without error, so numbers match the displayed
                 ' list.
-                stop1 = stop1 + 1
-                Item = CStr(stop1) + " : " & Item
+                ItemNo = ItemNo + 1
+                Item = CStr(ItemNo) + " : " & Item
                 If Item <> "" Then
                     S_Items = S_Items & vbCrLf & Item & vbCrLf
                 End If
 
                 ' True when this item's number is in the saved selection, so only chosen items go
                 ' into the notification text.
-                Dim IsNotintheList As Boolean = FindinArray(stop1, Ritems)
-                If IsNotintheList Then
+                Dim IsInTheList As Boolean = FindinArray(ItemNo, Ritems)
+                If IsInTheList Then
                     If Item <> "" Then Rtext = Rtext & vbCrLf & Item & vbCrLf
                 End If
 

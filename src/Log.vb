@@ -28,7 +28,7 @@ Public Class Log
     ''' <summary>
     ''' Wired to every log entry at creation, so clicking any entry shows this message.
     ''' </summary>
-    Private Sub gfButton_Click(ByVal sender As Object, _
+    Private Sub gfLogTxt_Click(ByVal sender As Object, _
     ByVal e As System.EventArgs)
 
         ' Obtain the object from a type conversion
@@ -49,25 +49,25 @@ Public Class Log
     Private Sub GradientFilledButtonSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GradientFilledButtonSend.Click
         AddLog(txtLog.Text)
     End Sub
-    Dim Top As Integer
+    Dim EntryTop As Integer
     Dim LogNo As Integer
-    Dim LastTop As Control
+    Dim LastEntry As Control
 
     Sub AddLog(ByVal Log As String)
         LogNo += 1
         ' Each entry sits one pixel below the previous one; the first entry has no predecessor and
-        ' keeps Top at zero.
-        If LogNo > 1 Then Top = LastTop.Top + LastTop.Height + 1
+        ' keeps EntryTop at zero.
+        If LogNo > 1 Then EntryTop = LastEntry.Top + LastEntry.Height + 1
 
         gfLogTxt = New LogTxt
         ' LogNo only increases, so each entry gets a distinct name.
         gfLogTxt.Name = "gfLogTxt" & LogNo
-        LastTop = gfLogTxt
+        LastEntry = gfLogTxt
         gfLogTxt.LogDetail = breakstring(Log, Me.Width)
-        gfLogTxt.Location = New Point(0, Top)
+        gfLogTxt.Location = New Point(0, EntryTop)
         ' Width is two pixels less than the form; height stays whatever LogTxt already has.
         gfLogTxt.Size = New System.Drawing.Size(Me.Width - 2, gfLogTxt.Height)
-        AddHandler gfLogTxt.Click, AddressOf gfButton_Click
+        AddHandler gfLogTxt.Click, AddressOf gfLogTxt_Click
         gfLogTxt.StartColor = Color.SlateBlue
         gfLogTxt.EndColor = Color.LightCyan
         PanelLogs.Controls.Add(gfLogTxt)
@@ -84,10 +84,10 @@ Public Class Log
         Dim inc As Integer
         Dim arr As New System.Collections.ArrayList()
         g = CreateGraphics()
-        Dim len_Renamed As Integer = Len(text)
+        Dim textLength As Integer = Len(text)
 
         ' Appends one character at a time and re-measures in drawFont until the line fills.
-        For inc = 1 To len_Renamed
+        For inc = 1 To textLength
             Dim tempstr As String = Microsoft.VisualBasic.Left(text, inc)
             strTemp = strTemp & Microsoft.VisualBasic.Right(tempstr, 1)
             sze = g.MeasureString(strTemp, drawFont)
@@ -119,7 +119,7 @@ Public Class Log
 
 #End Region
 
-#Region "pastor stuff"
+#Region "Painting"
     Private Sub PanelLogs_Paint(ByVal sender As System.Object, ByVal e As PaintEventArgs) Handles PanelLogs.Paint
         ' The gradient is drawn off-screen first, then copied to the panel in one DrawImage call.
         Dim newImage As Bitmap = _
