@@ -38,7 +38,7 @@ Public Class FeedReader
         xdoc.Load(FeedFile)
         If Err.Number > 0 Then
             ' When the list file cannot be loaded, the default feed becomes the only entry.
-            FeedList.ListBoxFeeds.Items.Add("http://static.espncricinfo.com/rss/livescores.xml")
+            FeedList.ListBoxFeeds.Items.Add(Fname)
             Exit Sub
         End If
         Dim Element As Object
@@ -59,7 +59,6 @@ Public Class FeedReader
         On Error Resume Next
         Dim xdoc As New XmlDocument
         Dim Ritems() As String
-        Dim newList As LinkLabel
         Dim Rtext As String
         Dim FeedName As String = FeedList.ListBoxFeeds.Text
         If FeedName = "" Then
@@ -69,7 +68,6 @@ Public Class FeedReader
         Dim ItemNo As Integer = 0
         Dim S_Items As String = ""
         xdoc.Load(FeedName)
-        newList = New LinkLabel
         ' Entries stay strings, so the sort is textual, which does not affect the lookup.
         Ritems = Split(SelectedItems, ",")
         Rtext = ""
@@ -81,7 +79,7 @@ Public Class FeedReader
         ' are counted too.
         For i As Integer = 0 To xdoc.DocumentElement.FirstChild.ChildNodes.Count - 1
             Dim child As XmlNode = xdoc.DocumentElement.FirstChild.ChildNodes(i)
-            Dim Item As Object = child.FirstChild.InnerText.ToString()
+            Dim Item As Object = child.FirstChild.InnerText
             If Err.Number = 0 Then
                 ' The number counts only nodes read without error, so numbers match the displayed
                 ' list.
@@ -155,15 +153,13 @@ Public Class FeedReader
     ''' </summary>
     Function FindinArray(ByVal Sno As Integer, ByVal xArray As String()) As Boolean
         If xArray.Length = 0 Then Return False
-        Dim found As Boolean = False
         Dim i As Integer
         For i = 0 To xArray.Length - 1
             If CInt(xArray(i)) = Sno Then
-                found = True
-                Return found
+                Return True
             End If
         Next
-        Return found
+        Return False
     End Function
 
     Private Sub mnuFeeds_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFeeds.Click

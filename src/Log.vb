@@ -20,8 +20,7 @@ Public Class Log
     ''' Paints the form's whole client area as a blue to white-smoke gradient, top to bottom.
     ''' </summary>
     Protected Overrides Sub OnPaintBackground(ByVal e As PaintEventArgs)
-        Dim g As Graphics = e.Graphics
-        GradientFill.Fill(g, Me.ClientRectangle, Color.Blue, Color.WhiteSmoke, GradientFill.FillDirection.TopToBottom)
+        GradientFill.Fill(e.Graphics, Me.ClientRectangle, Color.Blue, Color.WhiteSmoke, GradientFill.FillDirection.TopToBottom)
     End Sub
 
     Dim drawFont As New Font("Arial", 9, FontStyle.Regular)
